@@ -149,7 +149,7 @@ Partial Public Class Main
         rate_number = 1
         ' This pads the rate to at least three characters, so Mid$ always has a character at
         ' positions 1 to 3 to replace. For example, "7" becomes "700".
-        Rates_Num.Text = Left(Rates_Num.Text & "000", 3)
+        Rates_Num.Text = Microsoft.VisualBasic.Left(Rates_Num.Text & "000", 3)
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
@@ -285,7 +285,7 @@ Partial Public Class Main
     Private Sub Rates_num_TextChanged(sender As Object, e As EventArgs) Handles Rates_Num.TextChanged
         ' Assigning Text raises this event once more. On that second pass the length is 3, so it
         ' stops there.
-        If Len(Rates_Num.Text) > 3 Then Rates_Num.Text = Left(Rates_Num.Text, 3)
+        If Len(Rates_Num.Text) > 3 Then Rates_Num.Text = Microsoft.VisualBasic.Left(Rates_Num.Text, 3)
         Rates_Main_lbl.Text = Rates_Num.Text
 
     End Sub
@@ -317,7 +317,7 @@ Partial Public Class Main
         PressEnter_lbl.Show()
         Cursor.Clip = New Rectangle(Me.Location.X + 46, Me.Location.Y + 409, 227, 83)
         rate_number = 3
-        Rates_Num.Text = Left(Rates_Num.Text & "000", 3)
+        Rates_Num.Text = Microsoft.VisualBasic.Left(Rates_Num.Text & "000", 3)
     End Sub
 
 End Class

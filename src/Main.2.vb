@@ -1,4 +1,0 @@
-Partial Public Class Main
-    Inherits System.Windows.Forms.Form
-
-End Class
