@@ -90,6 +90,11 @@ Partial Public Class Main
         End If
     End Sub
 
+    Private Sub SpeedBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedBar.Scroll
+        Run_Timer.Interval = SpeedBar.Value * 500
+        LBRP_Timer.Interval = SpeedBar.Value * 500
+    End Sub
+
     Private Sub Display_Target_box(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         RatesBox.Hide()
         TargetBox.Show()
