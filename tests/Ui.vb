@@ -47,6 +47,21 @@ Friend Module Ui
         Control.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Control, New Object() {If(Args, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Waits for the dialog of that title to open.</summary>
+    Friend Function Dialog(ByVal Title As String) As Form
+        Dim Found As Form = Nothing
+        Until(Function()
+                  Found = Run(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open) Open.Text = Title AndAlso Open.Visible))
+                  Return Found IsNot Nothing
+              End Function, 30)
+        Return Found
+    End Function
+
+    ''' <summary>Clicks the button of that text on a dialog.</summary>
+    Friend Sub Press(ByVal Dialog As Form, ByVal Text As String)
+        Run(Sub() Dialog.Controls.OfType(Of Button).First(Function(Shown) Shown.Text = Text).PerformClick())
+    End Sub
+
     Friend Sub Until(ByVal Condition As Func(Of Boolean), ByVal Seconds As Integer)
         Dim Deadline As Date = Date.Now.AddSeconds(Seconds)
         While Not Condition()
