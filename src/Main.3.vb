@@ -153,11 +153,11 @@ Partial Public Class Main
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        System.Diagnostics.Process.Start("http://www.author-site.example")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.author-site.example")
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles CopyrightTag.Click
-        System.Diagnostics.Process.Start("http://www.author-site.example")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.author-site.example")
     End Sub
 
 

@@ -10,6 +10,17 @@ Public Class JobTests
         Return CType(Picture.Image, Bitmap).GetPixel(X, Y)
     End Function
 
+    ''' <summary>Runs the program in a process of its own, clicks what ends it there and says whether it ended.</summary>
+    Private Shared Function Ends(ByVal Clicked As String) As Boolean
+        Dim Info As New ProcessStartInfo("mono", """" & New Uri(GetType(Quit).Assembly.CodeBase).LocalPath & """ " & Clicked)
+        Info.UseShellExecute = False
+        Using Program As Process = Process.Start(Info)
+            If Program.WaitForExit(60000) Then Return Program.ExitCode = 0
+            Program.Kill()
+            Return False
+        End Using
+    End Function
+
     <Fact>
     Public Sub Start_FillsTheFirstCallAndTheLbrpTexts()
         Dim Main = Ui.Main()
@@ -188,6 +199,7 @@ Public Class JobTests
                    Assert.False(Boss.Visible)
                    Assert.True(Main.Visible)
                End Sub)
+        Assert.True(Ends("QUIT"))
     End Sub
 
     <Fact>
@@ -203,5 +215,89 @@ Public Class JobTests
                    Assert.False(About.Visible)
                    Assert.True(Main.Visible)
                End Sub)
+    End Sub
+
+    Private Shared Function Spoken(ByVal Since As Integer) As String()
+        Return Ui.Said().Substring(Since).Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Where(Function(Line) Line.StartsWith("SpVoice: ")).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Run_SpeaksTheCallOnTheFirstTickAndEverySeventhAndPausesWhenStopped()
+        Dim Main = Ui.Main()
+        Dim Since As Integer = Ui.Said().Length
+        Dim Call1 As String = "SpVoice: " & Ui.Run(Function() Main.EnochianPhonetic.Text)
+        Ui.Run(Sub()
+                   Ui.Raise(Main.Run_btn, "OnClick")
+                   Assert.True(Main.Run_Timer.Enabled)
+                   Assert.False(Main.Settings_btn.Visible)
+                   Main.Run_Timer.Enabled = False
+               End Sub)
+        For Tick As Integer = 1 To 8
+            Ui.Run(Sub() Ui.Raise(Main.Run_Timer, "OnTick"))
+            If Tick = 1 Then Ui.Until(Function() Spoken(Since).Length = 1, 30)
+        Next
+        Ui.Until(Function() Spoken(Since).Length = 2, 30)
+        Assert.Equal({Call1, Call1}, Spoken(Since))
+        Ui.Run(Sub()
+                   Assert.NotEqual(Main.Fire_clr.ForeColor, Main.Fire_clr.BackColor)
+                   Ui.Raise(Main.Run_btn, "OnClick")
+                   Assert.True(Main.Settings_btn.Visible)
+                   Assert.Equal(Main.Fire_clr.ForeColor, Main.Fire_clr.BackColor)
+                   Main.vox.Speak("held", 1)
+               End Sub)
+        Threading.Thread.Sleep(1000)
+        Assert.Equal(2, Spoken(Since).Length)
+        Ui.Run(Sub() Ui.Raise(Main.Run_btn, "OnClick"))
+        Ui.Until(Function() Spoken(Since).Length = 3, 30)
+        Ui.Run(Sub() Ui.Raise(Main.Run_btn, "OnClick"))
+    End Sub
+
+    <Fact>
+    Public Sub PerformLbrp_SpeaksTheSixTextsInOrderAndRestoresTheColours()
+        Dim Main = Ui.Main()
+        Dim Since As Integer = Ui.Said().Length
+        Ui.Run(Sub()
+                   Main.Invocation_East.Text = "East"
+                   Ui.Raise(Main.LBRP_btn, "OnClick")
+                   Assert.Equal(Cursors.WaitCursor, Main.Cursor)
+               End Sub)
+        Ui.Until(Function() Ui.Run(Function() Main.Cursor Is Cursors.Default), 120)
+        Ui.Run(Sub()
+                   Assert.Equal({Main.Qabalistic_Cross.Text, "East", "Ad-oh-nye", "Eh-hee-eh", "Ahg-lah", Main.Archangels_Invocation.Text}.Select(Function(Text) "SpVoice: " & Text), Spoken(Since))
+                   Assert.False(Main.LBRP_Timer.Enabled)
+                   Assert.Equal(Main.Air_clr.ForeColor, Main.Air_clr.BackColor)
+                   Assert.Equal(Main.Fire_clr.BackColor.ToArgb(), Pixel(Main.BottomSeal, 315, 247).ToArgb())
+                   Assert.True(Main.Run_btn.Visible)
+                   Main.Invocation_East.Text = "Yeh-ho-vah"
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Power_LightsUpUnderThePointerAndEndsTheProgram()
+        Dim Main = Ui.Main()
+        Ui.Run(Sub()
+                   Ui.Raise(Main.OnOff, "OnMouseHover")
+                   Assert.Equal(160, Pixel(Main.OnOff).B)
+                   Ui.Raise(Main.OnOff, "OnMouseLeave")
+                   Assert.Equal(64, Pixel(Main.OnOff).B)
+               End Sub)
+        Assert.True(Ends("OnOff"))
+    End Sub
+
+    <Fact>
+    Public Sub AuthorLinks_OpenTheSiteInTheDesktopsBrowser()
+        Dim Main = Ui.Main()
+        Dim Browser As String = Path.GetTempFileName()
+        Dim Opened As String = Browser & ".opened"
+        File.Delete(Opened)
+        File.WriteAllText(Browser, "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Opened & """" & vbLf)
+        Process.Start("chmod", "+x " & Browser).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", Browser)
+        Ui.Run(Sub()
+                   Ui.Raise(Main.PictureBox1, "OnClick")
+                   Ui.Raise(Main.CopyrightTag, "OnClick")
+               End Sub)
+        Ui.Until(Function() File.Exists(Opened) AndAlso File.ReadAllLines(Opened).Length = 2, 30)
+        Assert.Equal({"http://www.author-site.example", "http://www.author-site.example"}, File.ReadAllLines(Opened))
     End Sub
 End Class

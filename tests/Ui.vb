@@ -2,6 +2,8 @@ Imports System.Reflection
 Imports System.Threading
 Imports MagickLab3.My
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts the program once, as it starts itself, on a thread of its own, and runs the tests' steps
 ''' on that thread, where its forms live.
