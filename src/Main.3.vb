@@ -247,6 +247,7 @@ Partial Public Class Main
         ' downward.
         WishLabel.MaximumSize = New System.Drawing.Size(290, 0)
         WishLabel.AutoSize = True
+        WishLabel.SendToBack()
 
     End Sub
 
