@@ -5,8 +5,9 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     Private Sub cmdSpeak(ByVal text2 As String)
+        If BackgroundWorker1.IsBusy Then Exit Sub
         BackGroundWorker_Finished = 0
-        BackgroundWorker1.RunWorkerAsync()
+        BackgroundWorker1.RunWorkerAsync(text2)
 
     End Sub
 
@@ -33,9 +34,9 @@ Partial Public Class Main
             Return
         End If
         Dim bd As BitmapData = bmp.LockBits(New Rectangle(0, 0, bmp.Width, bmp.Height), Imaging.ImageLockMode.ReadWrite, bmp.PixelFormat)
-        ' Bytes per pixel is taken from the stride rather than the pixel format. For example, a
-        ' 32bpp width of 100 gives a stride of 400, so this is 4.
-        Dim bytesPerPixel As Integer = bd.Stride / bmp.Width
+        ' Bytes per pixel is taken from the pixel format, as the stride holds the row padding too.
+        ' For example, 32bpp gives 4.
+        Dim bytesPerPixel As Integer = Image.GetPixelFormatSize(bmp.PixelFormat) / 8
         ' Slack is the row padding after the last pixel. For example, a 24bpp width of 101 gives a
         ' stride of 304, 3 bytes per pixel and a slack of 1.
         Dim slack As Integer = bd.Stride - bmp.Width * bytesPerPixel
@@ -102,30 +103,35 @@ Partial Public Class Main
         colormatrix.Matrix33 = opacityvalue
         Dim imgAttribute As New ImageAttributes()
         imgAttribute.SetColorMatrix(colormatrix, ColorMatrixFlag.[Default], ColorAdjustType.Bitmap)
-        graphicsObj.DrawImage(img, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, img.Width,
-         img.Height, GraphicsUnit.Pixel, imgAttribute)
-        graphicsObj.Dispose()
+        Try
+            graphicsObj.DrawImage(img, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, img.Width,
+             img.Height, GraphicsUnit.Pixel, imgAttribute)
+        Finally
+            graphicsObj.Dispose()
+            imgAttribute.Dispose()
+        End Try
         Return bmp
     End Function
 
     Sub OpenAnImageInPicturebox2(ByRef pb As PictureBox)
-        Dim dlg As New OpenFileDialog()
+        Using dlg As New OpenFileDialog()
 
-        dlg.Filter = "Images|*.bmp; *.jpg; *.gif; *.png"
+            dlg.Filter = "Images|*.bmp; *.jpg; *.gif; *.png"
 
-        If (dlg.ShowDialog() = DialogResult.Cancel) Then
+            If (dlg.ShowDialog() = DialogResult.Cancel) Then
 
-            Exit Sub
-        End If
-        Try
-            Dim bmp As New Bitmap(dlg.FileName)
-            ' The old image is disposed only after the new file loads, so a failed load keeps the
-            ' current picture.
-            If (Not (IsNothing(pb.Image))) Then pb.Image.Dispose()
-            pb.Image = bmp
-        Catch
-            MsgBox("Not a valid image file.")
-        End Try
+                Exit Sub
+            End If
+            Try
+                Dim bmp As New Bitmap(dlg.FileName)
+                ' The old image is disposed only after the new file loads, so a failed load keeps the
+                ' current picture.
+                If (Not (IsNothing(pb.Image))) Then pb.Image.Dispose()
+                pb.Image = bmp
+            Catch
+                MsgBox("Not a valid image file.")
+            End Try
+        End Using
 
     End Sub
 

@@ -64,20 +64,21 @@ Partial Public Class Main
     ''' Cancelling exits without touching the picture box.
     ''' </summary>
     Sub OpenAnImageInPicturebox(ByRef pb As PictureBox)
-        Dim d As New OpenFileDialog
-        Dim B As Bitmap
+        Using d As New OpenFileDialog
+            Dim B As Bitmap
 
-        d.Filter = "Images|*.bmp; *.jpg; *.gif; *.png"
-        If d.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
-        Try
-            B = New Bitmap(d.FileName)
-            ' The old image is disposed only after the new file has been decoded, so an unreadable
-            ' file leaves the current image in place.
-            If Not IsNothing(pb.Image) Then pb.Image.Dispose()
-            pb.Image = B
-        Catch
-            MsgBox("Not a valid image file.")
-        End Try
+            d.Filter = "Images|*.bmp; *.jpg; *.gif; *.png"
+            If d.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            Try
+                B = New Bitmap(d.FileName)
+                ' The old image is disposed only after the new file has been decoded, so an unreadable
+                ' file leaves the current image in place.
+                If Not IsNothing(pb.Image) Then pb.Image.Dispose()
+                pb.Image = B
+            Catch
+                MsgBox("Not a valid image file.")
+            End Try
+        End Using
     End Sub
     ''' <summary>
     ''' Does nothing until UpdatePhoto has made a first copy, which only happens after a photo is

@@ -244,10 +244,16 @@ Partial Public Class Main
         ' TopSeal's client coordinates.
         newBrush.Color = Color.FromArgb(128, 0, 0, 0)
 
-        TopSeal.CreateGraphics.DrawString(WishText.Text, newFont, newBrush, 15, 135)
-
-        ' Form Refresh
+        ' Form Refresh, with TopSeal's own repaint, comes before the text is drawn, as a repaint
+        ' erases it
         Me.Refresh()
+        TopSeal.Update()
+
+        Using Seal As Graphics = TopSeal.CreateGraphics
+            Seal.DrawString(WishText.Text, newFont, newBrush, 15, 135)
+        End Using
+        newFont.Dispose()
+        newBrush.Dispose()
     End Sub
 
     Private Sub Main_LoadHandler(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

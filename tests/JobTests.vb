@@ -238,6 +238,14 @@ Public Class JobTests
         Next
         Ui.Until(Function() Spoken(Since).Length = 2, 30)
         Assert.Equal({Call1, Call1}, Spoken(Since))
+        Ui.Until(Function() Not Ui.Run(Function() Main.BackgroundWorker1.IsBusy), 30)
+        Dim Speak = Sub() Main.GetType().GetMethod("cmdSpeak", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Main, {"said"})
+        Ui.Run(Sub()
+                   Speak()
+                   Speak()
+               End Sub)
+        Ui.Until(Function() Spoken(Since).Length = 3, 30)
+        Assert.Equal("SpVoice: said", Spoken(Since)(2))
         Ui.Run(Sub()
                    Assert.NotEqual(Main.Fire_clr.ForeColor, Main.Fire_clr.BackColor)
                    Ui.Raise(Main.Run_btn, "OnClick")
@@ -246,9 +254,9 @@ Public Class JobTests
                    Main.vox.Speak("held", 1)
                End Sub)
         Threading.Thread.Sleep(1000)
-        Assert.Equal(2, Spoken(Since).Length)
+        Assert.Equal(3, Spoken(Since).Length)
         Ui.Run(Sub() Ui.Raise(Main.Run_btn, "OnClick"))
-        Ui.Until(Function() Spoken(Since).Length = 3, 30)
+        Ui.Until(Function() Spoken(Since).Length = 4, 30)
         Ui.Run(Sub() Ui.Raise(Main.Run_btn, "OnClick"))
     End Sub
 
