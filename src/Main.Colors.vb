@@ -34,7 +34,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub PictureBox10_Click(sender As System.Object, e As System.EventArgs) Handles Target_Photo2.Click
+    Private Sub Target_Photo2_Click(sender As System.Object, e As System.EventArgs) Handles Target_Photo2.Click
         OpenAnImageInPicturebox(Target_Photo2)
         UpdatePhoto()
 

@@ -193,7 +193,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub RateBox_Enter(sender As Object, e As EventArgs) Handles RateBox.MouseClick
+    Private Sub RateBox_MouseClick(sender As Object, e As EventArgs) Handles RateBox.MouseClick
         ' The flag is cleared first, so the reset runs once for each time it is set True. Further
         ' clicks do nothing until it is set True again.
         If Rates_On = True Then

@@ -222,12 +222,12 @@ Partial Public Class Main
     ''' Main is only hidden, so LBRP_Timer keeps ticking and a running sequence continues behind the
     ''' boss screen.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BossBtn.Click
+    Private Sub BossBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BossBtn.Click
         Me.Hide()
         BossForm.Show()
     End Sub
 
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpBtn.Click
+    Private Sub HelpBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpBtn.Click
         Me.Hide()
         About.Show()
     End Sub

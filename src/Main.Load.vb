@@ -4,10 +4,10 @@ Imports System.Runtime.InteropServices
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdSpeak(ByVal text2 As String)
+    Private Sub cmdSpeak(ByVal txt As String)
         If BackgroundWorker1.IsBusy Then Exit Sub
         BackGroundWorker_Finished = 0
-        BackgroundWorker1.RunWorkerAsync(text2)
+        BackgroundWorker1.RunWorkerAsync(txt)
 
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class Main
         System.Diagnostics.Process.Start("xdg-open", "http://www.author-site.example")
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles CopyrightTag.Click
+    Private Sub CopyrightTag_Click(sender As Object, e As EventArgs) Handles CopyrightTag.Click
         System.Diagnostics.Process.Start("xdg-open", "http://www.author-site.example")
     End Sub
 
