@@ -138,7 +138,7 @@ Partial Public Class Main
 
         ' Presets the dialog to the label's current colour. The dialog result is not checked, so
         ' cancelling writes that same colour back and the region is refilled unchanged.
-        ColorDialog1.Color = sender.backcolor
+        ColorDialog1.Color = sender.BackColor
 
 
         ColorDialog1.ShowDialog()

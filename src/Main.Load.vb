@@ -44,7 +44,7 @@ Partial Public Class Main
         Dim cStack As Stack = New Stack
         Dim bdScan0 As IntPtr = bd.Scan0
         Dim pressedColor As Byte(), replaceColor As Byte()
-        Dim iOffset, posX, posY As Integer
+        Dim iOffset As Integer
         Dim xOffset As Integer() = New Integer() {1, 0, -1, 0}
         Dim yOffset As Integer() = New Integer() {0, 1, 0, -1}
         Dim processedLines As Boolean() = New Boolean(bd.Stride * bmp.Height - 1) {}
@@ -211,8 +211,6 @@ Partial Public Class Main
         ' The key list must hold at least one item, or this throws.
         EnochianKey.SelectedIndex = 0
 
-        Dim temp As Point
-
         Dim maxFSM As Integer = 64  'Limits events that SC fires
         vox.EventInterests = maxFSM
         vox.AlertBoundary = maxFSM
@@ -236,14 +234,12 @@ Partial Public Class Main
 
 
         LBRP_Settings.Hide()
-        temp.X = 0 : temp.Y = 0
         ' Reparenting lets the transparent areas show the parent's image. The locations that
         ' follow are then relative to the new parent.
         TopSeal.Parent = BottomSeal
-        TopSeal.Location = temp
-        temp.X = 216 : temp.Y = 200
+        TopSeal.Location = New Point(0, 0)
         Target_Photo.Parent = TopSeal
-        Target_Photo.Location = temp
+        Target_Photo.Location = New Point(216, 200)
 
         Reset_Colors()
         Colors_Array_Load()
@@ -300,7 +296,7 @@ Partial Public Class Main
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         If Rates_On Then
             ' Enter key was pressed.
-            If msg.WParam.ToInt32() = 13 Then
+            If msg.WParam.ToInt32() = Keys.Enter Then
                 Rates_On = False
                 ' Rectangle.Empty releases the cursor confinement.
                 Cursor.Clip = Rectangle.Empty
