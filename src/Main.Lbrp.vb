@@ -256,8 +256,4 @@ Partial Public Class Main
         newBrush.Dispose()
     End Sub
 
-    Private Sub Main_LoadHandler(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Main_Load()
-    End Sub
-
 End Class
